@@ -1,0 +1,4 @@
+Partial Public Class ツール本体
+    Inherits System.Windows.Forms.Form
+
+End Class
