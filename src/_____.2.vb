@@ -534,6 +534,7 @@ Partial Public Class ツール本体
         If 治療CheckBox.Checked = True Then sukirusuu += 1
         If 愛CheckBox.Checked = True Then sukirusuu += 1
         If 解析CheckBox.Checked = True Then sukirusuu += 1
+        If 回収CheckBox.Checked = True Then sukirusuu += 1
         If 暗視CheckBox.Checked = True Then sukirusuu += 1
         If 食料調達CheckBox.Checked = True Then sukirusuu += 1
         If 体捌きそれ以外CheckBox.Checked = True Then sukirusuu += 1
@@ -545,7 +546,7 @@ Partial Public Class ツール本体
         If 逆手刀剣CheckBox.Checked = True Then sukirusuu += 1
         If 反撃CheckBox.Checked = True Then sukirusuu += 1
 
-        If 連携それ以外CheckBox.Checked = True Then sukirusuu += 1
+        If 連携刀剣CheckBox.Checked = True Then sukirusuu += 1
         If 射撃ハンドガンCheckBox.Checked = True Then sukirusuu += 1
         If 逆手ハンドガンCheckBox.Checked = True Then sukirusuu += 1
         If 曲撃ちCheckBox.Checked = True Then sukirusuu += 1
@@ -578,6 +579,7 @@ Partial Public Class ツール本体
         If ふい打ちCheckBox.Checked = True Then komanndosuu += 1
         If 体当りCheckBox.Checked = True Then komanndosuu += 1
         If ためるCheckBox.Checked = True Then komanndosuu += 1
+        If めいそうCheckBox.Checked = True Then komanndosuu += 1
         If たんけいCheckBox.Checked = True Then komanndosuu += 1
         If 崩拳CheckBox.Checked = True Then komanndosuu += 1
         If 乱舞CheckBox.Checked = True Then komanndosuu += 1
