@@ -82,7 +82,8 @@ Partial Public Class ツール本体
             initialSeed = searchHour * 65536 + searchMinute * 256 + searchSecond
             seed = initialSeed
             lastNaming = 1
-            For consumed = 0 To 14
+            ' The first 15 values only fill the history, so consumption counts start at 15.
+            For consumed = 0 To 詳細検索乱数消費NumericUpDown.Value - 詳細検索オフセットNumericUpDown.Value
                 For idx = 1 To 14
                     historyRaw(idx) = historyRaw(idx + 1)
                 Next
@@ -91,9 +92,8 @@ Partial Public Class ツール本体
                     lastNaming = Int(seed / 1.8446744073709552E+19 * 100) + 1
                     namingCount = namingCount + 1
                 End If
-                seed = (seed * multiplier + increment) Mod 18446744073709551616D
                 If consumed = 0 Then
-                    namingSeed = seed
+                    namingSeed = (seed * multiplier + increment) Mod 18446744073709551616D
                     Do
                         firstNaming = オート命名(CStr(Int(namingSeed / 1.8446744073709552E+19 * 100) + 1))
                         If firstNaming <> "佐藤" Then
@@ -102,8 +102,9 @@ Partial Public Class ツール本体
                         namingSeed = (namingSeed * multiplier + increment) Mod 18446744073709551616D
                     Loop
                 End If
-            Next
-            For consumed = 15 To 詳細検索乱数消費NumericUpDown.Value - 詳細検索オフセットNumericUpDown.Value
+                If consumed < 15 Then
+                    GoTo 次の消費
+                End If
                 If 詳細検索乱数消費NumericUpDown.Value >= 10 Then
                     consumeText = CStr(詳細検索乱数消費NumericUpDown.Value)
                     If (consumed + 詳細検索オフセットNumericUpDown.Value) Mod 10 ^ (Len(consumeText) - 2) = 0 Then
@@ -115,14 +116,6 @@ Partial Public Class ツール本体
 
                 Application.DoEvents()
 
-                For idx = 1 To 14
-                    historyRaw(idx) = historyRaw(idx + 1)
-                Next
-                historyRaw(15) = seed
-                If lastNaming <> Int(seed / 1.8446744073709552E+19 * 100) + 1 Then
-                    lastNaming = Int(seed / 1.8446744073709552E+19 * 100) + 1
-                    namingCount = namingCount + 1
-                End If
                 workSeed = seed
                 If 詳細検索オフセットNumericUpDown.Value >= 1 Then
                     For idx = 1 To 詳細検索オフセットNumericUpDown.Value
