@@ -219,7 +219,7 @@ Partial Public Class ツール本体
             乱数検索処理1()
         End If
         If (指定検索RadioButton.Checked = True) Then
-            ' A failed or empty hex parse leaves the bound at 0.
+            ' A failed or empty hex parse leaves the bound at 0; an empty upper box takes the default.
             UInt64.TryParse(指定検索乱数範囲下限TextBox.Text, System.Globalization.NumberStyles.HexNumber, Nothing, j)
             Dim k As UInt64
             UInt64.TryParse(指定検索乱数範囲上限TextBox.Text, System.Globalization.NumberStyles.HexNumber, Nothing, k)
@@ -228,6 +228,7 @@ Partial Public Class ツール本体
             End If
             If (指定検索乱数範囲上限TextBox.Text = "") Then
                 指定検索乱数範囲上限TextBox.Text = "147AE147AE14757"
+                k = &H147AE147AE14757UL
             End If
             If (j > k) Then
                 MessageBox.Show(Me, "指定検索で乱数検索する時は、乱数下限上限を" +

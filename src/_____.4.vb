@@ -660,29 +660,34 @@ Partial Public Class ツール本体
 
                 'テキストファイル読込データ反映
                 If DateErrorNum = 0 Then
-                    乱数列検索RadioButton.Checked = CBool(mode_1)
-                    乱数列検索時NumericUpDown.Value = CDec(mode_2)
-                    乱数列検索分NumericUpDown.Value = CDec(mode_3)
-                    乱数列検索秒NumericUpDown.Value = CDec(mode_4)
-                    乱数列検索乱数範囲上限NumericUpDown.Value = CDec(mode_6)
-                    乱数列検索乱数範囲下限NumericUpDown.Value = CDec(mode_5)
-                    命名順検索CheckBox.Checked = CBool(mode_7)
-                    Application.DoEvents()
-                    名前1ComboBox.SelectedIndex = CInt(mode_8)
-                    名前2ComboBox.SelectedIndex = CInt(mode_9)
-                    名前3ComboBox.SelectedIndex = CInt(mode_10)
-                    詳細検索RadioButton.Checked = CBool(mode_12)
-                    詳細検索開始時NumericUpDown.Value = CDec(mode_13)
-                    詳細検索開始分NumericUpDown.Value = CDec(mode_14)
-                    詳細検索開始秒NumericUpDown.Value = CDec(mode_15)
-                    詳細検索終了時NumericUpDown.Value = CDec(mode_16)
-                    詳細検索終了分NumericUpDown.Value = CDec(mode_17)
-                    詳細検索終了秒NumericUpDown.Value = CDec(mode_18)
-                    詳細検索乱数消費NumericUpDown.Value = CDec(mode_19)
-                    詳細検索オフセットNumericUpDown.Value = CDec(mode_20)
-                    合成物選択ComboBox.SelectedIndex = CInt(mode_22)
-                    Application.DoEvents()
-                    Application.DoEvents()
+                    ' A field that does not convert, or a value outside its box, counts as damage.
+                    Try
+                        乱数列検索RadioButton.Checked = CBool(mode_1)
+                        乱数列検索時NumericUpDown.Value = CDec(mode_2)
+                        乱数列検索分NumericUpDown.Value = CDec(mode_3)
+                        乱数列検索秒NumericUpDown.Value = CDec(mode_4)
+                        乱数列検索乱数範囲上限NumericUpDown.Value = CDec(mode_6)
+                        乱数列検索乱数範囲下限NumericUpDown.Value = CDec(mode_5)
+                        命名順検索CheckBox.Checked = CBool(mode_7)
+                        Application.DoEvents()
+                        名前1ComboBox.SelectedIndex = CInt(mode_8)
+                        名前2ComboBox.SelectedIndex = CInt(mode_9)
+                        名前3ComboBox.SelectedIndex = CInt(mode_10)
+                        詳細検索RadioButton.Checked = CBool(mode_12)
+                        詳細検索開始時NumericUpDown.Value = CDec(mode_13)
+                        詳細検索開始分NumericUpDown.Value = CDec(mode_14)
+                        詳細検索開始秒NumericUpDown.Value = CDec(mode_15)
+                        詳細検索終了時NumericUpDown.Value = CDec(mode_16)
+                        詳細検索終了分NumericUpDown.Value = CDec(mode_17)
+                        詳細検索終了秒NumericUpDown.Value = CDec(mode_18)
+                        詳細検索乱数消費NumericUpDown.Value = CDec(mode_19)
+                        詳細検索オフセットNumericUpDown.Value = CDec(mode_20)
+                        合成物選択ComboBox.SelectedIndex = CInt(mode_22)
+                        Application.DoEvents()
+                        Application.DoEvents()
+                    Catch ex As Exception
+                        DateError = 1
+                    End Try
                 End If
 
                 'テキストファイルの破損を検知

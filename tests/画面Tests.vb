@@ -29,6 +29,9 @@ Public Class 画面Tests
         Assert.True(form.刀系GroupBox.Enabled)
         Assert.False(form.剣系GroupBox.Enabled)
         Assert.False(form.耐性GroupBox.Enabled)
+
+        form.合成物選択ComboBox.SelectedIndex = 120
+        Assert.Equal("アイテムランク7", form.アイテムランクLabel.Text)
         form.Close()
     End Sub
 
@@ -145,8 +148,16 @@ Public Class 画面Tests
         応答しながら("OK", Sub() form.ファイル読込処理(file & ".none"))
         Assert.Equal({"ファイル読込エラー:指定したファイルが見つからなかったため、読込できませんでした。"}, 表示されたメッセージ)
         Dim lines As String() = IO.File.ReadAllLines(file)
-        lines(51) = "TrueTrue,0,0,0,0"
-        IO.File.WriteAllLines(file, lines)
+        IO.File.WriteAllLines(file, lines.Take(51).Concat({"TrueTrue,0,0,0,0"}))
+        応答しながら("OK", Sub() form.ファイル読込処理(file))
+        Assert.Equal({"ファイル読込エラー:txtファイル内のデータが破損しているため、破損したデータは読込できませんでした。"}, 表示されたメッセージ)
+
+        For Each damaged As String In {"True,1,2,3", "True,ab,0,0,0,250,False,0,0,0,"}
+            IO.File.WriteAllLines(file, {damaged}.Concat(lines.Skip(1)))
+            応答しながら("OK", Sub() form.ファイル読込処理(file))
+            Assert.Equal({"ファイル読込エラー:txtファイル内のデータが破損しているため、破損したデータは読込できませんでした。"}, 表示されたメッセージ)
+        Next
+        IO.File.WriteAllText(file, "")
         応答しながら("OK", Sub() form.ファイル読込処理(file))
         Assert.Equal({"ファイル読込エラー:txtファイル内のデータが破損しているため、破損したデータは読込できませんでした。"}, 表示されたメッセージ)
         form.Close()
