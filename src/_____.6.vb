@@ -1,4 +1,0 @@
-Partial Public Class ツール本体
-    Inherits System.Windows.Forms.Form
-
-End Class
