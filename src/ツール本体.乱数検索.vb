@@ -208,7 +208,7 @@ Partial Public Class ツール本体
     ''' the button, even when a range check has shown an error.
     ''' </summary>
     Sub 乱数検索処理()
-        Dim j As UInt64
+        Dim lowerBound As UInt64
         ' With no item chosen, index 0 is used so the slot lookup and later steps have a defined
         ' item.
         If (合成物選択ComboBox.SelectedIndex = -1) Then
@@ -216,88 +216,86 @@ Partial Public Class ツール本体
         End If
         検索中チェック禁止()
         If (乱数列検索RadioButton.Checked = True) Then
-            乱数検索処理1()
+            乱数列検索処理()
         End If
         If (指定検索RadioButton.Checked = True) Then
             ' A failed or empty hex parse leaves the bound at 0; an empty upper box takes the default.
-            UInt64.TryParse(指定検索乱数範囲下限TextBox.Text, System.Globalization.NumberStyles.HexNumber, Nothing, j)
-            Dim k As UInt64
-            UInt64.TryParse(指定検索乱数範囲上限TextBox.Text, System.Globalization.NumberStyles.HexNumber, Nothing, k)
+            UInt64.TryParse(指定検索乱数範囲下限TextBox.Text, System.Globalization.NumberStyles.HexNumber, Nothing, lowerBound)
+            Dim upperBound As UInt64
+            UInt64.TryParse(指定検索乱数範囲上限TextBox.Text, System.Globalization.NumberStyles.HexNumber, Nothing, upperBound)
             If (指定検索乱数範囲下限TextBox.Text = "") Then
                 指定検索乱数範囲下限TextBox.Text = "0"
             End If
             If (指定検索乱数範囲上限TextBox.Text = "") Then
                 指定検索乱数範囲上限TextBox.Text = "147AE147AE14757"
-                k = &H147AE147AE14757UL
+                upperBound = &H147AE147AE14757UL
             End If
-            If (j > k) Then
+            If (lowerBound > upperBound) Then
                 MessageBox.Show(Me, "指定検索で乱数検索する時は、乱数下限上限を" +
                                         "超えないように設定してください。",
                                         "乱数設定範囲エラー", MessageBoxButtons.OK,
                                         MessageBoxIcon.Warning)
             Else
-                乱数検索処理2()
+                指定検索処理()
             End If
         End If
         If (詳細検索RadioButton.Checked = True) Then
-            Dim h As Byte
-            Dim n As Byte
-            Dim r As Byte
-            Dim v As Byte
-            Dim y As Byte
-            Dim z As Byte
+            Dim startHour As Byte
+            Dim startMinute As Byte
+            Dim startSecond As Byte
+            Dim endHour As Byte
+            Dim endMinute As Byte
+            Dim endSecond As Byte
 
-            h = 詳細検索開始時NumericUpDown.Value
-            n = 詳細検索開始分NumericUpDown.Value
-            r = 詳細検索開始秒NumericUpDown.Value
-            v = 詳細検索終了時NumericUpDown.Value
-            y = 詳細検索終了分NumericUpDown.Value
-            z = 詳細検索終了秒NumericUpDown.Value
+            startHour = 詳細検索開始時NumericUpDown.Value
+            startMinute = 詳細検索開始分NumericUpDown.Value
+            startSecond = 詳細検索開始秒NumericUpDown.Value
+            endHour = 詳細検索終了時NumericUpDown.Value
+            endMinute = 詳細検索終了分NumericUpDown.Value
+            endSecond = 詳細検索終了秒NumericUpDown.Value
 
-            'ここで検索開始時刻と終了時刻のチェック処理を入れる
-            Dim start1 As UInt64
-            Dim end1 As UInt64
+            Dim startTime As UInt64
+            Dim endTime As UInt64
             ' Packs hour, minute and second into separate bytes so a single integer comparison
             ' orders the times. For example, 1:02:03 gives 0x010203 = 66051.
-            start1 = h * 65536 + n * 256 + r
-            end1 = v * 65536 + y * 256 + z
-            If (start1 > end1) Then
+            startTime = startHour * 65536 + startMinute * 256 + startSecond
+            endTime = endHour * 65536 + endMinute * 256 + endSecond
+            If (startTime > endTime) Then
                 MessageBox.Show(Me, "詳細検索で乱数検索する時は、検索終了時刻を検索開始時刻" +
                                         "以降の時刻になるように設定してください。",
                                         "時刻設定範囲エラー", MessageBoxButtons.OK,
                                         MessageBoxIcon.Warning)
             Else
-                乱数検索処理3()
+                詳細検索処理()
             End If
 
         End If
         If (初期装備検索RadioButton.Checked = True) Then
-            Dim h As Byte
-            Dim n As Byte
-            Dim r As Byte
-            Dim v As Byte
-            Dim y As Byte
-            Dim z As Byte
-            h = 詳細検索開始時NumericUpDown.Value
-            n = 詳細検索開始分NumericUpDown.Value
-            r = 詳細検索開始秒NumericUpDown.Value
-            v = 詳細検索終了時NumericUpDown.Value
-            y = 詳細検索終了分NumericUpDown.Value
-            z = 詳細検索終了秒NumericUpDown.Value
+            Dim startHour As Byte
+            Dim startMinute As Byte
+            Dim startSecond As Byte
+            Dim endHour As Byte
+            Dim endMinute As Byte
+            Dim endSecond As Byte
+            startHour = 詳細検索開始時NumericUpDown.Value
+            startMinute = 詳細検索開始分NumericUpDown.Value
+            startSecond = 詳細検索開始秒NumericUpDown.Value
+            endHour = 詳細検索終了時NumericUpDown.Value
+            endMinute = 詳細検索終了分NumericUpDown.Value
+            endSecond = 詳細検索終了秒NumericUpDown.Value
 
-            'ここで検索開始時刻と終了時刻のチェック処理を入れる
-            Dim start1 As UInt64
-            Dim end1 As UInt64
+            Dim startTime As UInt64
+            Dim endTime As UInt64
             ' Uses the same packing and start-before-end rule as the detailed search.
-            start1 = h * 65536 + n * 256 + r
-            end1 = v * 65536 + y * 256 + z
-            If (start1 > end1) Then
+            startTime = startHour * 65536 + startMinute * 256 + startSecond
+            endTime = endHour * 65536 + endMinute * 256 + endSecond
+            If (startTime > endTime) Then
                 MessageBox.Show(Me, "初期装備検索で乱数検索する時は、検索終了時刻を" +
                                         "検索開始時刻以降の時刻になるように設定してください。",
                                         "時刻設定範囲エラー", MessageBoxButtons.OK,
                                         MessageBoxIcon.Warning)
             Else
-                乱数検索処理4()
+                初期装備検索処理()
             End If
 
         End If
@@ -371,7 +369,7 @@ Partial Public Class ツール本体
     ''' value as two 8-digit hex halves, its fraction of 2^64 and its roll, plus any repeat and
     ''' naming-order marks.
     ''' </summary>
-    Sub 乱数検索処理1()
+    Sub 乱数列検索処理()
         'Doイベントは必要簡潔な場面で使用するようにして重さを軽減する
         Dim meisei As UInt64
         '乱数列検索

@@ -5,7 +5,7 @@ Partial Public Class ツール本体
     ''' 指定検索: lists every value, taken オフセット steps after the current seed, that lies within
     ''' the two hexadecimal bounds, both inclusive.
     ''' </summary>
-    Public Sub 乱数検索処理2()
+    Public Sub 指定検索処理()
         乱数候補検索(2)
     End Sub
 
@@ -13,12 +13,12 @@ Partial Public Class ツール本体
     ''' 詳細検索: simulates the synthesis of the item chosen in 合成物選択ComboBox and lists each
     ''' consumption count whose result meets every checked condition.
     ''' </summary>
-    Public Sub 乱数検索処理3()
+    Public Sub 詳細検索処理()
         乱数候補検索(3)
     End Sub
 
     ''' <summary>
-    ''' The loops and output of 乱数検索処理4 with one test per consumption count: mode 2 tests the
+    ''' The loops and output of 初期装備検索処理 with one test per consumption count: mode 2 tests the
     ''' value against the 指定検索 bounds, mode 3 the synthesis in 合成判定.
     ''' </summary>
     Sub 乱数候補検索(ByVal mode As Byte)
@@ -213,7 +213,7 @@ Partial Public Class ツール本体
     End Sub
 
     ''' <summary>
-    ''' Simulates the synthesis of the chosen item from rawValues(1) on, as 乱数検索処理4 does for
+    ''' Simulates the synthesis of the chosen item from rawValues(1) on, as 初期装備検索処理 does for
     ''' its three items, and returns the listing of every value consumed, or "" when a checked
     ''' condition is not met.
     ''' </summary>
@@ -382,7 +382,7 @@ Partial Public Class ツール本体
             End If
             startIdx = 7
         End If
-        ' The bonus rolls of 乱数検索処理4. Each kind that comes takes a slot the first time, while
+        ' The bonus rolls of 初期装備検索処理. Each kind that comes takes a slot the first time, while
         ' fewer than the item's free slots are filled, and keeps the Ave or 上昇幅 it came with.
         For idx = startIdx + 1 To 138
             If ratios(idx) < thresholds(bonusCount + 1) Then
@@ -594,7 +594,7 @@ Partial Public Class ツール本体
     End Function
 
     ''' <summary>
-    ''' One line of the listing in 乱数検索処理4's format: the value as two 8-digit hex halves, its
+    ''' One line of the listing in 初期装備検索処理's format: the value as two 8-digit hex halves, its
     ''' ratio to 15 places, the label and the auto-name for that value.
     ''' </summary>
     Function 乱数行(ByVal value As ULong, ByVal label As String) As String

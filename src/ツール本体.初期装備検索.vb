@@ -7,7 +7,7 @@ Partial Public Class ツール本体
     ''' aid kit, in that order. It appends a full step listing for each candidate whose
     ''' qualities pass all three filters.
     ''' </summary>
-    Public Sub 乱数検索処理4()
+    Public Sub 初期装備検索処理()
         Dim startHour As Byte = CByte(詳細検索開始時NumericUpDown.Value)
         Dim startMinute As Byte = CByte(詳細検索開始分NumericUpDown.Value)
         Dim startSecond As Byte = CByte(詳細検索開始秒NumericUpDown.Value)
