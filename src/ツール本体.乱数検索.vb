@@ -371,25 +371,25 @@ Partial Public Class ツール本体
     ''' </summary>
     Sub 乱数列検索処理()
         'Doイベントは必要簡潔な場面で使用するようにして重さを軽減する
-        Dim meisei As UInt64
+        Dim matchCount As UInt64
         '乱数列検索
         Dim ht As Byte
         Dim mt As Byte
         Dim st As Byte
         '乱数列検索時刻
-        Dim byouka As UInt64
-        Dim kamatasseed As UInt64
+        Dim initialSeed As UInt64
+        Dim consumed As UInt64
         '乱数列検索乱数範囲上限
-        Dim tyodaisseed As UInt64
+        Dim upperLimit As UInt64
         Dim seed As UInt64
         '乱数初期化
-        Dim nextseed10 As UInt64
-        Dim nextseed20 As UInt64
+        Dim multiplier As UInt64
+        Dim increment As UInt64
         '乱数使用量
-        Dim j As UInt64
+        Dim lastNaming As UInt64
         Dim fx As Double
-        Dim 嗜好 As String
-        Dim 種類 As String
+        Dim skipMark As String
+        Dim limitText As String
         Dim 命名 As String
         Dim tyuushi As Boolean
 
@@ -401,81 +401,78 @@ Partial Public Class ツール本体
         st = 乱数列検索秒NumericUpDown.Value
 
         meizyunkensaki_num = 0
-        meisei = 0
+        matchCount = 0
 
         If (命名順検索CheckBox.Checked = True) Then
-            Me.Text = "命名順一致" & meisei
+            Me.Text = "命名順一致" & matchCount
         Else
             Me.Text = "乱数列表示処理中です…"
         End If
 
         ' The start seed is the packed time, so 0:01:30 gives 0x11E = 286.
-        byouka = ht * 65536 + mt * 256 + st '起動時刻設定
-        seed = byouka '種時刻設定
-        j = 1
+        initialSeed = ht * 65536 + mt * 256 + st '起動時刻設定
+        seed = initialSeed '種時刻設定
+        lastNaming = 1
 
-        嗜好 = "" '嗜好
-        種類 = "" '種類
+        skipMark = ""
+        limitText = ""
         命名 = "" '命名
 
         ' Generator constants: next = seed × 6726279311198226789 + 2531011, taken modulo 2^64.
-        nextseed10 = 6726279311198226789 '乱数初期化
-        nextseed20 = 2531011 '乱数初期化
+        multiplier = 6726279311198226789 '乱数初期化
+        increment = 2531011 '乱数初期化
 
         検索結果表示TextBox.Text = ""
-        Dim teisuu1 As String
-        Dim teisuu2 As String
-        Dim shoki_seed_hex1 As String
-        teisuu1 = ""
-        Dim zyoushikiseisuu As Integer
+        Dim result As String
+        Dim seedHex As String
+        Dim hexText As String
+        result = ""
         Dim keta As Integer
-        shoki_seed_hex1 = Hex(byouka)
-        teisuu2 = ""
-        If shoki_seed_hex1 = "0" Then
-            teisuu2 = "0000000000000000"
+        hexText = Hex(initialSeed)
+        seedHex = ""
+        If hexText = "0" Then
+            seedHex = "0000000000000000"
         Else
             ' Left-pads the hex text to 16 digits so it splits into two 8-digit halves; 286 gives
             ' "00000000 0000011E".
-            zyoushikiseisuu = 16 - Len(shoki_seed_hex1)
-            For keta = 1 To zyoushikiseisuu
-                teisuu2 = teisuu2 & "0"
+            For keta = 1 To 16 - Len(hexText)
+                seedHex = seedHex & "0"
             Next
-            teisuu2 = teisuu2 & Hex(byouka)
+            seedHex = seedHex & Hex(initialSeed)
         End If
 
-        teisuu1 = teisuu1 + "◆起動時刻 " & ht & ":" & mt & ":" & st & vbCrLf
-        teisuu1 = teisuu1 + "◆初期seed " + Mid(teisuu2, 1, 8) + " " + Mid(teisuu2, 9, 16) + vbCrLf
+        result = result + "◆起動時刻 " & ht & ":" & mt & ":" & st & vbCrLf
+        result = result + "◆初期seed " + Mid(seedHex, 1, 8) + " " + Mid(seedHex, 9, 16) + vbCrLf
 
         '検索乱数範囲上限キャスト処理
-        tyodaisseed = CULng(乱数列検索乱数範囲上限NumericUpDown.Value)
+        upperLimit = CULng(乱数列検索乱数範囲上限NumericUpDown.Value)
         ' Both ends are inclusive, so an upper limit of 100 processes 101 values, steps 0 to 100.
-        For kamatasseed = 0 To tyodaisseed
+        For consumed = 0 To upperLimit
             Application.DoEvents()
             ' Throttles label updates on long runs. With an upper limit of 12345 (5 digits) the
-            ' label changes every 10^3 = 1000 steps; below 10 it changes every step. 種類 is
-            ' borrowed here as scratch text.
+            ' label changes every 10^3 = 1000 steps; below 10 it changes every step.
             If (乱数列検索乱数範囲上限NumericUpDown.Value >= 10) Then
-                種類 = 乱数列検索乱数範囲上限NumericUpDown.Value
-                If kamatasseed Mod (10 ^ (Len(種類) - 2)) = 0 Then
-                    処理状況表示Label.Text = "検索時刻" & ht & ":" & mt & ":" & st & " 乱数消費" & kamatasseed & "回"
+                limitText = 乱数列検索乱数範囲上限NumericUpDown.Value
+                If consumed Mod (10 ^ (Len(limitText) - 2)) = 0 Then
+                    処理状況表示Label.Text = "検索時刻" & ht & ":" & mt & ":" & st & " 乱数消費" & consumed & "回"
                 End If
             Else
-                処理状況表示Label.Text = "検索時刻" & ht & ":" & mt & ":" & st & " 乱数消費" & kamatasseed & "回"
+                処理状況表示Label.Text = "検索時刻" & ht & ":" & mt & ":" & st & " 乱数消費" & consumed & "回"
             End If
 
             ' fx is the seed as a fraction of 2^64, and Int(fx * 100) + 1 is the roll, normally 1
             ' to 100. A seed of 2^63 gives fx 0.5 and roll 51.
             fx = seed / 1.8446744073709552E+19
-            ' j holds the last roll that was not a repeat, starting at 1; step 0 never updates it.
-            ' A roll equal to j is marked as skipped and leaves j unchanged, so in a run of equal
-            ' rolls every one after the first is marked.
-            If (kamatasseed >= 1) Then
+            ' lastNaming holds the last roll that was not a repeat, starting at 1; step 0 never
+            ' updates it. A roll equal to lastNaming is marked as skipped and leaves it unchanged, so
+            ' in a run of equal rolls every one after the first is marked.
+            If (consumed >= 1) Then
                 'スキップ処理
-                If (j <> Int(fx * 100) + 1) Then
-                    j = Int(fx * 100) + 1
-                    嗜好 = "" '嗜好
+                If (lastNaming <> Int(fx * 100) + 1) Then
+                    lastNaming = Int(fx * 100) + 1
+                    skipMark = ""
                 Else
-                    嗜好 = " ↓スキップ"
+                    skipMark = " ↓スキップ"
                 End If
             End If
 
@@ -505,9 +502,9 @@ Partial Public Class ツール本体
                             If (名前3ComboBox.SelectedIndex + 1 =
                             Int(fx * 100) + 1) Then
                                 命名 = " ★命名順一致"
-                                meisei += 1
-                                Me.Text = "命名順一致" & meisei
-                                処理状況表示Label.Text = "検索時刻" & ht & ":" & mt & ":" & st & " 乱数消費" & kamatasseed & "回"
+                                matchCount += 1
+                                Me.Text = "命名順一致" & matchCount
+                                処理状況表示Label.Text = "検索時刻" & ht & ":" & mt & ":" & st & " 乱数消費" & consumed & "回"
                                 Application.DoEvents()
                                 ' After a full match, tracking restarts from the next roll, so
                                 ' matches never overlap.
@@ -520,36 +517,35 @@ Partial Public Class ツール本体
                 End If
             End If
 
-            shoki_seed_hex1 = Hex(seed)
-            teisuu2 = ""
-            If shoki_seed_hex1 = "0" Then
-                teisuu2 = "0000000000000000"
+            hexText = Hex(seed)
+            seedHex = ""
+            If hexText = "0" Then
+                seedHex = "0000000000000000"
             Else
-                zyoushikiseisuu = 16 - Len(shoki_seed_hex1)
-                For keta = 1 To zyoushikiseisuu
-                    teisuu2 = teisuu2 & "0"
+                For keta = 1 To 16 - Len(hexText)
+                    seedHex = seedHex & "0"
                 Next
-                teisuu2 = teisuu2 & Hex(seed)
+                seedHex = seedHex & Hex(seed)
             End If
 
             ' Steps below the lower limit are still generated so the seed keeps advancing, but
             ' they are not written out.
-            If kamatasseed >= 乱数列検索乱数範囲下限NumericUpDown.Value Then
-                teisuu1 &= "消費" & kamatasseed & " " &
-                    Mid(teisuu2, 1, 8) & " " &
-                    Mid(teisuu2, 9, 16) & " " &
+            If consumed >= 乱数列検索乱数範囲下限NumericUpDown.Value Then
+                result &= "消費" & consumed & " " &
+                    Mid(seedHex, 1, 8) & " " &
+                    Mid(seedHex, 9, 16) & " " &
                     Format(fx, "0.000000000000000") & " " &
-                    オート命名(Int(fx * 100) + 1) & 嗜好 &
+                    オート命名(Int(fx * 100) + 1) & skipMark &
                         命名 & vbCrLf
             End If
 
             ' Must run after the line is written, so each line shows the seed that produced its
             ' roll.
-            seed = (seed * nextseed10 + nextseed20) Mod 18446744073709551616D
+            seed = (seed * multiplier + increment) Mod 18446744073709551616D
 
             ' Stops 100 characters short of the box's MaxLength so the text still fits. Resetting
             ' the caption makes the check below end the loop.
-            If Len(teisuu1) >= (検索結果表示TextBox.MaxLength - 100) Then
+            If Len(result) >= (検索結果表示TextBox.MaxLength - 100) Then
                 MessageBox.Show(Me, "検索結果に表示できる文字数を超えてしまうため、" +
                                         "検索を終了します。", "結果表示文字数限界", MessageBoxButtons.OK,
                                         MessageBoxIcon.Asterisk)
@@ -563,17 +559,17 @@ Partial Public Class ツール本体
                 Application.DoEvents()
             End If
 
-        Next kamatasseed
+        Next consumed
 
         ' After a full run, the For leaves the counter one past the upper limit, so the decrement
         ' makes the label show the last step processed. An early exit already holds that step.
         If (tyuushi = False) Then
-            kamatasseed -= 1
+            consumed -= 1
         End If
         Application.DoEvents()
 
-        処理状況表示Label.Text = "検索時刻" & ht & ":" & mt & ":" & st & " 乱数消費" & kamatasseed & "回"
-        検索結果表示TextBox.Text = teisuu1
+        処理状況表示Label.Text = "検索時刻" & ht & ":" & mt & ":" & st & " 乱数消費" & consumed & "回"
+        検索結果表示TextBox.Text = result
 
         ' In naming mode the title keeps the match count.
         If (命名順検索CheckBox.Checked = False) Then
