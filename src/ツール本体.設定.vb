@@ -99,7 +99,7 @@ Partial Public Class ツール本体
     ''' offset is 170, the offset becomes 165. The offset handler then sees 165 &gt;= 165 and writes
     ''' back the same 180, so no further ValueChanged is raised.
     ''' </summary>
-    Private Sub 乱数消費NumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles 詳細検索乱数消費NumericUpDown.ValueChanged
+    Private Sub 詳細検索乱数消費NumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles 詳細検索乱数消費NumericUpDown.ValueChanged
         If 詳細検索乱数消費NumericUpDown.Value <= 詳細検索オフセットNumericUpDown.Value + 15 Then
             詳細検索オフセットNumericUpDown.Value = 詳細検索乱数消費NumericUpDown.Value - 15
         End If
@@ -110,7 +110,7 @@ Partial Public Class ツール本体
     ''' consumption is 250, consumption becomes 255. When a file is loaded, consumption is set
     ''' before the offset. So a saved pair of 180/170 can come back as 185/170.
     ''' </summary>
-    Private Sub オフセットNumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles 詳細検索オフセットNumericUpDown.ValueChanged
+    Private Sub 詳細検索オフセットNumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles 詳細検索オフセットNumericUpDown.ValueChanged
         If 詳細検索オフセットNumericUpDown.Value >= 詳細検索乱数消費NumericUpDown.Value - 15 Then
             詳細検索乱数消費NumericUpDown.Value = 詳細検索オフセットNumericUpDown.Value + 15
         End If
@@ -715,7 +715,7 @@ Partial Public Class ツール本体
     ''' setting the lower bound to 300 while the upper bound is 250 raises the upper bound to 300.
     ''' The upper-bound handler then writes the same 300 back and stops.
     ''' </summary>
-    Private Sub 乱数列表示乱数範囲下限NumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles 乱数列検索乱数範囲下限NumericUpDown.ValueChanged
+    Private Sub 乱数列検索乱数範囲下限NumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles 乱数列検索乱数範囲下限NumericUpDown.ValueChanged
         If 乱数列検索乱数範囲上限NumericUpDown.Value <= 乱数列検索乱数範囲下限NumericUpDown.Value Then
             乱数列検索乱数範囲上限NumericUpDown.Value = 乱数列検索乱数範囲下限NumericUpDown.Value
         End If
@@ -725,7 +725,7 @@ Partial Public Class ツール本体
     ''' This is the mirror of the lower-bound handler. When the upper bound drops below the lower
     ''' bound, the lower bound follows it down to the same value.
     ''' </summary>
-    Private Sub 乱数列表示乱数範囲上限NumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles 乱数列検索乱数範囲上限NumericUpDown.ValueChanged
+    Private Sub 乱数列検索乱数範囲上限NumericUpDown_ValueChanged(sender As Object, e As EventArgs) Handles 乱数列検索乱数範囲上限NumericUpDown.ValueChanged
         If 乱数列検索乱数範囲下限NumericUpDown.Value >= 乱数列検索乱数範囲上限NumericUpDown.Value Then
             乱数列検索乱数範囲下限NumericUpDown.Value = 乱数列検索乱数範囲上限NumericUpDown.Value
         End If
