@@ -480,20 +480,18 @@ Partial Public Class ツール本体
         Const batu As String = "×"
         Const marutop As String = "○"
         Const maruru As String = "◎"
-        Dim oki As Double = okiniirilist
         Dim stro As String = ""
 
-        If (0 <= oki And oki < 1 / 3) Then
+        If (0 <= okiniirilist And okiniirilist < 1 / 3) Then
             stro = batu
         End If
 
         ' The three ranges do not overlap, so the order of these checks does not matter. A
         ' negative value or a value of 1 or more matches none and returns "".
-        If (1 / 3 <= oki And oki < 5 / 6) Then
+        If (1 / 3 <= okiniirilist And okiniirilist < 5 / 6) Then
             stro = marutop
         End If
 
-        ' oki holds a copy of okiniirilist, so testing either one gives the same result.
         If (5 / 6 <= okiniirilist And okiniirilist < 1) Then
             stro = maruru
         End If

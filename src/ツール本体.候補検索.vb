@@ -22,12 +22,12 @@ Partial Public Class ツール本体
     ''' value against the 指定検索 bounds, mode 3 the synthesis in 合成判定.
     ''' </summary>
     Sub 乱数候補検索(ByVal mode As Byte)
-        Dim startHour As Byte = CByte(詳細検索開始時NumericUpDown.Value)
-        Dim startMinute As Byte = CByte(詳細検索開始分NumericUpDown.Value)
-        Dim startSecond As Byte = CByte(詳細検索開始秒NumericUpDown.Value)
-        Dim endHour As Byte = CByte(詳細検索終了時NumericUpDown.Value)
-        Dim endMinute As Byte = CByte(詳細検索終了分NumericUpDown.Value)
-        Dim endSecond As Byte = CByte(詳細検索終了秒NumericUpDown.Value)
+        Dim startHour As Byte = 詳細検索開始時NumericUpDown.Value
+        Dim startMinute As Byte = 詳細検索開始分NumericUpDown.Value
+        Dim startSecond As Byte = 詳細検索開始秒NumericUpDown.Value
+        Dim endHour As Byte = 詳細検索終了時NumericUpDown.Value
+        Dim endMinute As Byte = 詳細検索終了分NumericUpDown.Value
+        Dim endSecond As Byte = 詳細検索終了秒NumericUpDown.Value
         Dim searchHour As Byte
         Dim searchMinute As Byte
         Dim searchSecond As Byte
@@ -237,9 +237,9 @@ Partial Public Class ツール本体
         Dim bonusLimit As Double
         Dim attack As Double
         Dim kindValue As Double
-        Dim statusThreshold As Double = CDbl(各ステータス上昇幅の閾値NumericUpDown.Value)
-        Dim resistThreshold As Double = CDbl(各耐性上昇幅の閾値NumericUpDown.Value)
-        Dim skillThreshold As Double = CDbl(各スキル上昇幅の閾値NumericUpDown.Value)
+        Dim statusThreshold As Double = 各ステータス上昇幅の閾値NumericUpDown.Value
+        Dim resistThreshold As Double = 各耐性上昇幅の閾値NumericUpDown.Value
+        Dim skillThreshold As Double = 各スキル上昇幅の閾値NumericUpDown.Value
         Dim quality As String
         Dim favorite As String
         Dim mark As String

@@ -8,12 +8,12 @@ Partial Public Class ツール本体
     ''' qualities pass all three filters.
     ''' </summary>
     Public Sub 初期装備検索処理()
-        Dim startHour As Byte = CByte(詳細検索開始時NumericUpDown.Value)
-        Dim startMinute As Byte = CByte(詳細検索開始分NumericUpDown.Value)
-        Dim startSecond As Byte = CByte(詳細検索開始秒NumericUpDown.Value)
-        Dim endHour As Byte = CByte(詳細検索終了時NumericUpDown.Value)
-        Dim endMinute As Byte = CByte(詳細検索終了分NumericUpDown.Value)
-        Dim endSecond As Byte = CByte(詳細検索終了秒NumericUpDown.Value)
+        Dim startHour As Byte = 詳細検索開始時NumericUpDown.Value
+        Dim startMinute As Byte = 詳細検索開始分NumericUpDown.Value
+        Dim startSecond As Byte = 詳細検索開始秒NumericUpDown.Value
+        Dim endHour As Byte = 詳細検索終了時NumericUpDown.Value
+        Dim endMinute As Byte = 詳細検索終了分NumericUpDown.Value
+        Dim endSecond As Byte = 詳細検索終了秒NumericUpDown.Value
         Dim searchHour As Byte
         Dim searchMinute As Byte
         Dim searchSecond As Byte
@@ -28,7 +28,6 @@ Partial Public Class ツール本体
         Dim initialSeed As ULong
         Dim namingSeed As ULong
         Dim seed As ULong
-        Dim currentValue As ULong
         Dim workSeed As ULong
         Dim multiplier As ULong
         Dim increment As ULong
@@ -43,10 +42,8 @@ Partial Public Class ツール本体
         Dim attributeCount As ULong
         Dim characterCount As ULong
         Dim favoriteCount As ULong
-        Dim firstRatio As Double
         Dim historyRatio(15) As Double
         Dim ratios(138) As Double
-        Dim work(10) As Double
         Dim thresholds(6) As Double
         Dim bonusLimit As Double
         Dim seedHex As String
@@ -138,12 +135,11 @@ Partial Public Class ツール本体
                     Application.DoEvents()
 
                 Next
-                currentValue = seed
-                historyRaw(15) = currentValue
+                historyRaw(15) = seed
                 ' Dividing by 2^64 maps the 64-bit value onto [0, 1). The auto-naming number
                 ' is that ratio × 100, rounded down, plus 1, giving 1 to 100. A value of
                 ' 8000000000000000 hex gives 0.5 and number 51.
-                historyRatio(15) = currentValue / 1.8446744073709552E+19
+                historyRatio(15) = seed / 1.8446744073709552E+19
                 historyNaming(15) = Int(historyRatio(15) * 100) + 1
                 ' Marks a value whose naming number repeats the previous one. On the first
                 ' step, entry 14 is still 0, which no number from 1 to 100 equals, so that
@@ -204,9 +200,8 @@ Partial Public Class ツール本体
                     Application.DoEvents()
 
                 Next
-                currentValue = seed
-                historyRaw(15) = currentValue
-                historyRatio(15) = currentValue / 1.8446744073709552E+19
+                historyRaw(15) = seed
+                historyRatio(15) = seed / 1.8446744073709552E+19
                 historyNaming(15) = Int(historyRatio(15) * 100) + 1
                 If historyNaming(14) = historyNaming(15) Then
                     historyMark(15) = " ↓スキップ"
@@ -248,7 +243,6 @@ Partial Public Class ツール本体
 
                     Next
                 End If
-                firstRatio = workSeed / 1.8446744073709552E+19
                 ' Precomputes 138 consecutive values and their ratios. Every roll in the
                 ' passes below is read from these arrays, which are sized for indexes 1 to
                 ' 138.
