@@ -255,14 +255,14 @@ Partial Public Class ツール本体
     Function コマンドテーブル(ByRef komanndolist As String)
         ' Converted to Integer rather than Byte, so a value above 255 returns unchanged instead of
         ' throwing. A non-numeric string still throws.
-        Dim not2nd As Integer = komanndolist '変換する(不都合だったのでInteagerに)
+        Dim komanndotable As Integer = komanndolist '変換する(不都合だったのでInteagerに)
 
         ' Indices 30, 46, 55, 61, 62, 64 to 66, 69 to 71 and 76 and above have no command table,
         ' so the numeric string comes back unchanged. Codes beyond a table's last Case also come
         ' back unchanged.
         Select Case 合成物選択ComboBox.SelectedIndex '必要なテーブルを選択
             Case 0 To 14 '射径拳
-                Select Case not2nd
+                Select Case komanndotable
                     Case 1
                         komanndolist = "強打"
                     Case 2
@@ -289,7 +289,7 @@ Partial Public Class ツール本体
             ' Knife indices are split across three tables, and together the three tables plus
             ' 刀・天狗丸 cover every index from 15 to 29.
             Case 16, 17, 19, 20, 24, 25 'ナイフ一部除く
-                Select Case not2nd
+                Select Case komanndotable
                     Case 1
                         komanndolist = "電光石火"
                     Case 2
@@ -298,7 +298,7 @@ Partial Public Class ツール本体
                         komanndolist = "柄打ち"
                 End Select
             Case 18, 22, 26, 27, 28 'ナイフ一部専用
-                Select Case not2nd
+                Select Case komanndotable
                     Case 1
                         komanndolist = "構える"
                     Case 2
@@ -319,7 +319,7 @@ Partial Public Class ツール本体
                 End Select
 
             Case 15, 21, 23, 29
-                Select Case not2nd '刀・天狗丸
+                Select Case komanndotable '刀・天狗丸
                     Case 1
                         komanndolist = "構える"
                     Case 2
@@ -343,7 +343,7 @@ Partial Public Class ツール本体
 
                 End Select
             Case 31, 34, 35, 37, 38, 42, 43, 44, 45 '銃全般、グレ除く
-                Select Case not2nd
+                Select Case komanndotable
                     Case 1
                         komanndolist = "連射"
                     Case 2
@@ -355,7 +355,7 @@ Partial Public Class ツール本体
                 End Select
 
             Case 32, 36, 40
-                Select Case not2nd '短機関銃
+                Select Case komanndotable '短機関銃
                     Case 1
                         komanndolist = "フルオート"
                     Case 2
@@ -363,13 +363,13 @@ Partial Public Class ツール本体
                 End Select
 
             Case 49, 52, 57
-                Select Case not2nd 'ショットガン
+                Select Case komanndotable 'ショットガン
                     Case 1
                         komanndolist = "スラッグ"
                 End Select
 
             Case 48, 50, 54
-                Select Case not2nd 'マシンガン
+                Select Case komanndotable 'マシンガン
                     Case 1
                         komanndolist = "フルオート"
                     Case 2
@@ -381,14 +381,14 @@ Partial Public Class ツール本体
                 End Select
 
             Case 33, 39, 41
-                Select Case not2nd 'ブラスター
+                Select Case komanndotable 'ブラスター
                     Case 1
                         komanndolist = "抜きうち"
                     Case 2
                         komanndolist = "ねらう"
                 End Select
             Case 47, 51, 53, 56, 58, 59, 60, 63, 67, 68, 72, 73, 74, 75
-                Select Case not2nd 'ライフル
+                Select Case komanndotable 'ライフル
                     Case 1
                         komanndolist = "ねらう"
 
